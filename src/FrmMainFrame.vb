@@ -1,7 +1,7 @@
 Option Explicit On
 Imports System.Text.RegularExpressions
-Imports com.lowagie.text
-Imports com.lowagie.text.pdf
+Imports iTextSharp.text
+Imports iTextSharp.text.pdf
 
 ''' <summary>
 ''' Main window. It hosts FrmPDF inside Panel2, lays FrmMain and FrmDraw over the same area, lists
@@ -448,15 +448,15 @@ EndProc:
 
             document = New Document(pageSize)
             '3.ContentByteオブジェクトと読み込んだPDFのテンプレートを生成
-            writer = PdfWriter.getInstance(document, New java.io.FileOutputStream(fileName))
+            writer = PdfWriter.getInstance(document, New System.IO.FileStream(fileName, System.IO.FileMode.Create))
             ' PDFを開いた直後の表示モード
-            writer.setViewerPreferences(8208)
+            writer.ViewerPreferences = 8208
             'ドキュメント作成者設定
             document.addAuthor(userName)
             document.open()
             ' Direct content draws above the paragraphs added through document, so the template
             ' and image lie over the tag lines.
-            contentByte = writer.getDirectContent()
+            contentByte = writer.DirectContent
             '新規ページ追加（元データ１ページ分） 
             document.newPage()
             page1 = writer.getImportedPage(readerPDF, 1)
@@ -948,7 +948,7 @@ EndProce:
 
             graphi = System.Drawing.Graphics.FromImage(G_bmpImgDisp)
             'KsCommunのイメージを載せるためのコントロール設定 
-            koma = New Bitmap(My.Resources.KscSampleLogo)
+            koma = New Bitmap(My.Resources.SolvenoSampleLogo)
             'ラインシェイプの背景色を透過にします。
             koma.MakeTransparent(Color.FromArgb(255, 255, 254))
 
