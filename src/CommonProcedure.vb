@@ -14,6 +14,7 @@ Public Module CommonProcedure
             CommonVariables.G_PgmFolder = My.Application.Info.DirectoryPath.ToString
 
             Dim CrtURL As String = ""   'コマンドライン引数保存領域
+            If CmdArgs.Length > 0 Then CrtURL = CmdArgs(0)
 
             'コマンドライン引数がない場合(=URLを空白に)
             If Trim(CrtURL) = "" Then
@@ -257,9 +258,10 @@ Public Module CommonProcedure
                 Dim truncTo As Integer
 
                 len = filePath.Length()
-                ' For "C:\a\b.pdf", len 10 and idx 4 give "b.pdf". With no "\", idx is -1 and the
-                ' whole string is kept.
-                idx = filePath.LastIndexOf("\")
+                ' For "C:\a\b.pdf", len 10 and idx 4 give "b.pdf"; "/" and "\" both count as the
+                ' separator where the system takes both. With no separator, idx is -1 and the whole
+                ' string is kept.
+                idx = filePath.LastIndexOfAny(New Char() {Path.DirectorySeparatorChar, Path.AltDirectorySeparatorChar})
                 truncTo = len - idx
                 fileName = filePath.Substring(idx + 1, truncTo - 1)
 

@@ -37,14 +37,16 @@ Public Class FrmCreatePDF
 
             With webBrowserForPrinting
                 .Url = New System.Uri(G_CrtURL)
+                Timer1.Enabled = True
 
-                ' DoEvents lets navigation progress on this UI thread. The loop ends only when the
-                ' browser is idle and the page is complete.
+                ' DoEvents lets navigation progress on this UI thread. The loop ends when the
+                ' browser is idle and the page is complete, or when Timer1 times out.
                 While (.IsBusy = True) Or (.ReadyState <> WebBrowserReadyState.Complete)
                     Application.DoEvents()
                     If WebWaitTimeOut = True Then
                         Timer1.Enabled = False
                         MsgBox("このページは全体を読み込むことができません。最大サイズでPDFを作成します。", MsgBoxStyle.Critical)
+                        Exit While
                     End If
                 End While
                 Timer1.Enabled = False

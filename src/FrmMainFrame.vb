@@ -44,6 +44,11 @@ Public Class FrmMainFrame
             FrmPDF.TopLevel = False
             Panel2.Controls.Add(FrmPDF)
             FrmPDF.Show()
+            FrmPDF.PDFDisp()
+            '入力レイヤー(FrmMain)をPanel2の上に重ねて表示
+            Me.AddOwnedForm(FrmMain)
+            FrmMain.Show()
+            Call FrmMainPctBaseSetting()
 
             ''''''''' 描画のための位置合わせを行う為、argument値の計算を行う '''''''''
             ' 四辺のフレーム幅を求める（辺によって異なる可能性があるため、長方形の左側の枠幅を左右ともに使っていいのか不明）
@@ -319,7 +324,7 @@ Public Class FrmMainFrame
         ColorDialog1.ShowDialog()
         ' Pure black is swapped for SelectBlackColor(). MakeRakugakiBitmap makes ARGB(255,0,0,0)
         ' transparent, so strokes in that exact colour would vanish from the saved image.
-        If ColorDialog1.Color = Color.Black Then
+        If ColorDialog1.Color.ToArgb() = Color.Black.ToArgb() Then
             'アプリで設定した黒色使用
             G_SelColor = SelectBlackColor()
         Else
