@@ -36,6 +36,7 @@ Public Module CommonProcedure
             ' ShowDialog returns only after the dialog closes, so other instances are killed and
             ' the main frame started only after that.
             FrmCreatePDF.ShowDialog()
+            FrmCreatePDF.Dispose()
 
             '起動済みの同名プロセスを終了
             ProcEnd()

@@ -630,6 +630,7 @@ EndProc:
             If blnLoadPdf = False Then
                 'UTL読み込みの場合はPDFを作る
                 FrmCreatePDF.ShowDialog()
+                FrmCreatePDF.Dispose()
             End If
             ' PDF1ページデータを描画
             FrmPDF.PDFDisp()
