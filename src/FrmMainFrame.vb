@@ -448,8 +448,11 @@ EndProc:
             docWidth = pageSize.width()
             docHeight = pageSize.height()
             ' PNG keeps the transparency, so the PDF page shows through around the strokes.
-            ' AddImgToPDF reads this file back.
-            G_bmpImgDisp.Save(CON_DRAW_IMG, Imaging.ImageFormat.Png)
+            ' AddImgToPDF reads this file back. It is written through a FileStream, which opens
+            ' the path the way every other file of the program is opened.
+            Using pngFile As New System.IO.FileStream(CON_DRAW_IMG, System.IO.FileMode.Create)
+                G_bmpImgDisp.Save(pngFile, Imaging.ImageFormat.Png)
+            End Using
 
             document = New Document(pageSize)
             '3.ContentByteオブジェクトと読み込んだPDFのテンプレートを生成

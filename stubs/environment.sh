@@ -4,3 +4,8 @@
 export MONO_IOMAP=all MONO_BROWSER_ENGINE=webkit
 export XDG_RUNTIME_DIR="${XDG_RUNTIME_DIR:-/tmp/runtime-$(id -u)}"
 mkdir -p "$XDG_RUNTIME_DIR" && chmod 700 "$XDG_RUNTIME_DIR"
+# Windows の MS ゴシック(c:\windows\fonts\msgothic.ttc)の代わりに Debian の wqy-zenhei.ttc を今のフォルダに置く
+# (MONO_IOMAP では File.Exists は "\" の名前のまま、FileStream は "/" 区切りのパスを開く)
+font=/usr/share/fonts/truetype/wqy/wqy-zenhei.ttc
+ln -sf "$font" 'c:\windows\fonts\msgothic.ttc'
+mkdir -p c:/windows/fonts && ln -sf "$font" c:/windows/fonts/msgothic.ttc

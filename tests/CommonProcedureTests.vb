@@ -3,6 +3,7 @@ Imports InClip
 ''' <summary>
 ''' 各ジョブが頼る CommonProcedure の規則
 ''' </summary>
+<Collection("InClip")>
 Public Class CommonProcedureTests
     <Fact>
     Public Sub VScrollFormMovesByTheWheelAndStaysOnThePage()

@@ -3,6 +3,7 @@ Imports InClip
 ''' <summary>
 ''' ジョブ3(ペン)・4(消しゴム)・5(文字)・6(色)
 ''' </summary>
+<Collection("InClip")>
 Public Class DrawTests
     Private Shared Sub Drag(ByVal target As Control, ByVal x1 As Integer, ByVal x2 As Integer, ByVal y As Integer)
         Raise(target, "OnMouseDown", Mouse(x1, y))

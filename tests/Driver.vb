@@ -170,3 +170,22 @@ Public Class Answers
         tick.Dispose()
     End Sub
 End Class
+
+''' <summary>
+''' すべてのテストは一つのアプリ(既定のフォームと G_ 変数)を共有するので一つのコレクションで順に走らせ、
+''' 最後に開いているフォームを閉じる(ファイナライザーに任せると Mono が終了時に落ちる)
+''' </summary>
+<CollectionDefinition("InClip")>
+Public Class AppCollection
+    Implements ICollectionFixture(Of AppFixture)
+End Class
+
+Public Class AppFixture
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            f.Dispose()
+        Next
+    End Sub
+End Class

@@ -1,3 +1,4 @@
+<Collection("InClip")>
 Public Class HelpTests
     <Fact>
     Public Sub HelpOpensWithTabsAndCloses()

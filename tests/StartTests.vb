@@ -3,6 +3,7 @@ Imports InClip
 ''' <summary>
 ''' ジョブ1(起動)・2(メイン画面)・14(スクロール)
 ''' </summary>
+<Collection("InClip")>
 Public Class StartTests
     <Fact>
     Public Sub MainCapturesThePageGivenOnTheCommandLine()
