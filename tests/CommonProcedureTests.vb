@@ -53,7 +53,6 @@ Public Class CommonProcedureTests
 
     <Fact>
     Public Sub ChangeCursolPicksTheToolsCursor()
-        G_PgmFolder = InClip.My.MyProject.Application.Info.DirectoryPath
         Dim frm As Form = New Form
         ChangeCursol(frm, CommonConst.PenTool)
         Assert.Equal(Cursors.Cross, frm.Cursor)

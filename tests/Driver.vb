@@ -74,7 +74,6 @@ Friend Module Driver
     Public Function Started(Optional ByVal fresh As Boolean = False) As FrmMainFrame
         If fresh AndAlso frame IsNot Nothing Then frame.Dispose()
         If frame IsNot Nothing AndAlso Not frame.IsDisposed Then Return frame
-        G_PgmFolder = Folder
         If G_CrtURL = "" OrElse Not IO.File.Exists(WorkingCopy) Then
             G_CrtURL = PageUrl("InClip Page")
             Forms.FrmCreatePDF.ShowDialog()
@@ -182,6 +181,13 @@ End Class
 
 Public Class AppFixture
     Implements IDisposable
+
+    ''' <summary>
+    ''' Main と同じく、最初にプログラム配置パスを決める(CommonConst の一時フォルダ名はこれから作られる)
+    ''' </summary>
+    Public Sub New()
+        G_PgmFolder = Folder
+    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
