@@ -123,14 +123,24 @@ Public Class SaveTests
 
     <Fact>
     Public Sub OpeningASavedPdfStartsAnEditOfThatFile()
-        Dim frame = Fresh("Old Title_20260101120000(someone).pdf")
-        Dim old = Saved().Single()
+        Dim frame = Fresh("Gone_20260101120000(someone).pdf", "Old Title_20260101120000(someone).pdf")
+        Dim old = Saved().Single(Function(f) f.Contains("Old Title"))
+        Dim click = Sub(name As String)
+                        Dim node = frame.TreeView1.Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text.StartsWith(name))
+                        Raise(frame.TreeView1, "OnMouseDown", Mouse(node.Bounds.X + 2, node.Bounds.Y + 2))
+                    End Sub
+        frame.TreeView1.Enabled = True
+        IO.File.Delete(Saved().Single(Function(f) f.Contains("Gone")))
+        Using answers As New Answers(confirmed, Answers.Reply(DialogResult.OK))
+            click("Gone")
+            Assert.StartsWith("ファイルが開けません。", answers.Seen(1))
+        End Using
+        Assert.Equal({"Old Title_20260101120000(someone)"}, Nodes(frame))
+
         Stroke(frame)
         Forms.FrmDraw.PictureBox1.Controls.Add(New Label With {.Text = "メモ"})
-        frame.TreeView1.Enabled = True
-        Dim node = frame.TreeView1.Nodes(0)
         Using answers As New Answers(confirmed)
-            Raise(frame.TreeView1, "OnMouseDown", Mouse(node.Bounds.X + 2, node.Bounds.Y + 2))
+            click("Old Title")
         End Using
         Assert.Equal(IO.File.ReadAllBytes(old), IO.File.ReadAllBytes(WorkingCopy))
         Assert.Equal("Old Title", G_CrtWebTitle)
@@ -141,6 +151,16 @@ Public Class SaveTests
         Dim text = PdfText(Saved().Single(Function(f) f.Contains("(" & user & ")")))
         Assert.Contains("<InClipModUser> " & user & " </InClipModUser>", text)
         Assert.DoesNotContain("<InClipURL>", text)
+
+        ' 再読込は取り直さず作業用PDFを表示し直す(InputBox には開いたファイルのパス)
+        Stroke(frame)
+        Using answers As New Answers(Typed(old))
+            Raise(frame.pctBtnReload, "OnClick", EventArgs.Empty)
+        End Using
+        Assert.Equal(old, G_CrtURL)
+        Assert.Equal("Old Title", G_CrtWebTitle)
+        Assert.Equal(IO.File.ReadAllBytes(old), IO.File.ReadAllBytes(WorkingCopy))
+        Assert.Equal(0, Pixel(35, 20).A)
     End Sub
 
     ''' <summary>
