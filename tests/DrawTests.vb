@@ -5,16 +5,6 @@ Imports InClip
 ''' </summary>
 <Collection("InClip")>
 Public Class DrawTests
-    Private Shared Sub Drag(ByVal target As Control, ByVal x1 As Integer, ByVal x2 As Integer, ByVal y As Integer)
-        Raise(target, "OnMouseDown", Mouse(x1, y))
-        Raise(target, "OnMouseMove", Mouse(x2, y))
-        Raise(target, "OnMouseUp", Mouse(x2, y))
-    End Sub
-
-    Private Shared Function Pixel(ByVal x As Integer, ByVal y As Integer) As Color
-        Return Forms.FrmMain.bmpFrmDrow.GetPixel(x, y)
-    End Function
-
     <Fact>
     Public Sub PenDrawsAndEraserClears()
         Dim frame = Started()

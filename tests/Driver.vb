@@ -97,15 +97,20 @@ Friend Module Driver
     End Function
 
     ''' <summary>
-    ''' 処理が終わるまで(または秒数まで)メッセージを回す
+    ''' 押してなぞって離す
     ''' </summary>
-    Public Sub Pump(ByVal seconds As Double)
-        Dim until = Now.AddSeconds(seconds)
-        While Now < until
-            Application.DoEvents()
-            Threading.Thread.Sleep(10)
-        End While
+    Public Sub Drag(ByVal target As Control, ByVal x1 As Integer, ByVal x2 As Integer, ByVal y As Integer)
+        Raise(target, "OnMouseDown", Mouse(x1, y))
+        Raise(target, "OnMouseMove", Mouse(x2, y))
+        Raise(target, "OnMouseUp", Mouse(x2, y))
     End Sub
+
+    ''' <summary>
+    ''' 描画レイヤー(FrmDraw)のビットマップの色
+    ''' </summary>
+    Public Function Pixel(ByVal x As Integer, ByVal y As Integer) As Color
+        Return Forms.FrmMain.bmpFrmDrow.GetPixel(x, y)
+    End Function
 End Module
 
 ''' <summary>

@@ -48,10 +48,6 @@ Public Class SaveTests
         Return Poppler("pdftotext", file, "{0} -")
     End Function
 
-    Private Shared Function Pixel(ByVal x As Integer, ByVal y As Integer) As Color
-        Return Forms.FrmMain.bmpFrmDrow.GetPixel(x, y)
-    End Function
-
     Private Shared Function Nodes(ByVal frame As FrmMainFrame) As List(Of String)
         Return frame.TreeView1.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).ToList()
     End Function
@@ -59,9 +55,7 @@ Public Class SaveTests
     Private Shared Sub Stroke(ByVal frame As FrmMainFrame)
         G_SelColor = Color.Red
         Raise(frame.pctBtnPen, "OnClick", EventArgs.Empty)
-        Raise(Forms.FrmMain.pctBase, "OnMouseDown", Mouse(10, 20))
-        Raise(Forms.FrmMain.pctBase, "OnMouseMove", Mouse(60, 20))
-        Raise(Forms.FrmMain.pctBase, "OnMouseUp", Mouse(60, 20))
+        Drag(Forms.FrmMain.pctBase, 10, 60, 20)
     End Sub
 
     Private Shared Function Save(ByVal frame As FrmMainFrame, ParamArray replies() As Action(Of Form)) As List(Of String)
