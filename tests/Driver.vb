@@ -111,6 +111,12 @@ Friend Module Driver
     Public Function Pixel(ByVal x As Integer, ByVal y As Integer) As Color
         Return Forms.FrmMain.bmpFrmDrow.GetPixel(x, y)
     End Function
+    ''' <summary>
+    ''' ツリーに並ぶファイル名
+    ''' </summary>
+    Public Function Nodes(ByVal frame As FrmMainFrame) As List(Of String)
+        Return frame.TreeView1.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).ToList()
+    End Function
 End Module
 
 ''' <summary>

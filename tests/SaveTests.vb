@@ -48,10 +48,6 @@ Public Class SaveTests
         Return Poppler("pdftotext", file, "{0} -")
     End Function
 
-    Private Shared Function Nodes(ByVal frame As FrmMainFrame) As List(Of String)
-        Return frame.TreeView1.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).ToList()
-    End Function
-
     Private Shared Sub Stroke(ByVal frame As FrmMainFrame)
         G_SelColor = Color.Red
         Raise(frame.pctBtnPen, "OnClick", EventArgs.Empty)

@@ -41,9 +41,8 @@ Public Class StartTests
         Assert.Same(frame, Forms.FrmMain.Owner)
         Assert.Same(Forms.FrmMain, Forms.FrmDraw.Owner)
         Assert.Equal(New Size(1536, 3000), Forms.FrmMain.pctBase.Size)
-        Dim names = frame.TreeView1.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).ToList()
-        Assert.Contains("Saved_20261215120000(user)", names)
-        Assert.DoesNotContain("RenderedPage", names)
+        Assert.Contains("Saved_20261215120000(user)", Nodes(frame))
+        Assert.DoesNotContain("RenderedPage", Nodes(frame))
     End Sub
 
     <Fact>
