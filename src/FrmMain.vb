@@ -43,6 +43,10 @@ Public Class FrmMain
                 ' not move the form away from the screen origin.
                 .Location = New Point(0, 0)
             End With
+            ' X11ではTransparencyKeyが効かないため、描画フォームが受けたマウス操作をマウス用レイヤーへ渡す
+            AddHandler FrmDraw.PictureBox1.MouseDown, AddressOf pctBase_MouseDown
+            AddHandler FrmDraw.PictureBox1.MouseMove, AddressOf pctBase_MouseMove
+            AddHandler FrmDraw.PictureBox1.MouseUp, AddressOf pctBase_MouseUp
             ' FrmDrawPicBoxGraphics sizes the bitmap from PictureBox1, so the control settings
             ' must be applied before it.
             With FrmDraw.PictureBox1

@@ -10,7 +10,7 @@ Public Class DrawTests
         Dim frame = Started()
         G_SelColor = Color.Red
         Raise(frame.pctBtnPen, "OnClick", EventArgs.Empty)
-        Drag(Forms.FrmMain.pctBase, 10, 60, 20)
+        Drag(Forms.FrmDraw.PictureBox1, 10, 60, 20)
         Assert.Equal(Color.Red.ToArgb(), Pixel(35, 20).ToArgb())
         Assert.Equal(0, Pixel(35, 40).A)
 
@@ -18,13 +18,13 @@ Public Class DrawTests
         Raise(Forms.FrmMain.pctBase, "OnMouseEnter", EventArgs.Empty)
         Assert.NotEqual(Cursors.Default, Forms.FrmMain.Cursor)
         Assert.NotEqual(Cursors.Cross, Forms.FrmMain.Cursor)
-        Drag(Forms.FrmMain.pctBase, 10, 60, 20)
+        Drag(Forms.FrmDraw.PictureBox1, 10, 60, 20)
         Assert.Equal(0, Pixel(35, 20).A)
 
         Dim url = G_CrtURL
         G_CrtURL = ""
         Raise(frame.pctBtnPen, "OnClick", EventArgs.Empty)
-        Drag(Forms.FrmMain.pctBase, 10, 60, 40)
+        Drag(Forms.FrmDraw.PictureBox1, 10, 60, 40)
         G_CrtURL = url
         Assert.Equal(0, Pixel(35, 40).A)
     End Sub
@@ -48,10 +48,10 @@ Public Class DrawTests
         Raise(frame.pctBtnMoji, "OnClick", EventArgs.Empty)
         Dim before = Labels().Count
         Using answers As New Answers(Sub(f) DirectCast(f, FrmFont).btnCancel.PerformClick(), TypeText(""), TypeText("メモ"))
-            Raise(Forms.FrmMain.pctBase, "OnMouseDown", Mouse(50, 60))
-            Raise(Forms.FrmMain.pctBase, "OnMouseDown", Mouse(50, 60))
+            Raise(Forms.FrmDraw.PictureBox1, "OnMouseDown", Mouse(50, 60))
+            Raise(Forms.FrmDraw.PictureBox1, "OnMouseDown", Mouse(50, 60))
             Assert.Equal(before, Labels().Count)
-            Raise(Forms.FrmMain.pctBase, "OnMouseDown", Mouse(50, 60))
+            Raise(Forms.FrmDraw.PictureBox1, "OnMouseDown", Mouse(50, 60))
         End Using
         Dim label = Labels().Last()
         Assert.Equal(before + 1, Labels().Count)
