@@ -21,7 +21,7 @@ mv "$out/runner/xunit.console.exe.config" "$out/runner/InClipTests.exe.config"
 cd "$out"
 . ../../../../stubs/environment.sh
 rm -f results.xml
-timeout 900 xvfb-run -a mono runner/InClipTests.exe Tests.dll -noshadow -parallel none -xml results.xml || true
+timeout 900 xvfb-run -a mono runner/InClipTests.exe Tests.dll -noshadow -parallel none -notrait Run=Child -xml results.xml || true
 [ -f results.xml ] || { echo "0 passed, tests did not finish"; exit 1; }
 passed=$(grep -o 'passed="[0-9]*"' results.xml | head -1 | tr -dc 0-9)
 failed=$(grep -o 'failed="[0-9]*"' results.xml | head -1 | tr -dc 0-9)

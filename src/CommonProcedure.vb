@@ -55,19 +55,24 @@ Public Module CommonProcedure
     Public Sub ExitSystem()
         ' The temp files and the Acrobat control are cleaned up first because the process is ended
         ' with Kill below, which runs no close handlers or Finally blocks.
-        DeleteFile(CON_PDF_FILE1)
-        DeleteFile(CON_PDF_FILE2)
-        DeleteFile(CON_PDF_FILE3)
-        DeleteFile(CON_DRAW_IMG)
-        FrmPDF.AxAcroPDF1.Dispose()
+        ' 削除に失敗してErrEndから再び呼ばれたときは、削除せずにプロセスを終了する
+        Static blnExiting As Boolean
+        If blnExiting = False Then
+            blnExiting = True
+            DeleteFile(CON_PDF_FILE1)
+            DeleteFile(CON_PDF_FILE2)
+            DeleteFile(CON_PDF_FILE3)
+            DeleteFile(CON_DRAW_IMG)
+            FrmPDF.AxAcroPDF1.Dispose()
+        End If
 
         Dim ps() As System.Diagnostics.Process
 
         ps = System.Diagnostics.Process.GetProcessesByName(
         System.Diagnostics.Process.GetCurrentProcess().ProcessName)
 
-        '見つかったプロセスを終了
-        ps(0).Kill()
+        '見つかったプロセスのうち、自分自身のプロセスを終了
+        Array.Find(ps, Function(p) p.Id = System.Diagnostics.Process.GetCurrentProcess().Id).Kill()
     End Sub
 
     ''' <summary>
@@ -268,9 +273,9 @@ Public Module CommonProcedure
 
                 len = fileName.Length()
                 ' Only the last extension is removed, so "a.b.pdf" gives "a.b". A name without "."
-                ' makes Substring throw, which ends the application through ErrEnd.
+                ' is kept whole.
                 idx = fileName.LastIndexOf(".")
-                fileName = fileName.Substring(0, idx)
+                If idx >= 0 Then fileName = fileName.Substring(0, idx)
 
                 haveValue = fileName
             End If

@@ -349,7 +349,7 @@ Public Class FrmMain
             '現在のマウスカーソルの座標を構造体に代入
             StartRect.X = e.X
             ' StartRect holds where the press landed inside the label. It is only updated for a
-            ' left press in MojiTool, but MouseUp always uses it.
+            ' left press in MojiTool, and MouseUp moves the label only for such a press.
             StartRect.Y = e.Y
         Catch ex As Exception
             CommonProcedure.ErrEnd(ex)
@@ -364,6 +364,9 @@ Public Class FrmMain
 
     Public Sub lblEdit_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
         Try
+            '左マウスボタン以外、文字描画モード以外なら、関数を抜ける
+            If e.Button <> Windows.Forms.MouseButtons.Left Then Exit Sub
+            If G_ToolType <> CommonConst.MojiTool Then Exit Sub
             '操作対象のコントロール、マウスカーソルを押した時の座標から算出した位置に移動
             Dim ctrl As Control = CType(sender, Control)
             ' The label moves by the distance between press and release. Pressed at (5,3) and

@@ -715,7 +715,8 @@ EndProce:
         Try
             '最小化を無視する
             If WindowState = FormWindowState.Minimized Then
-                ' The overlays are hidden while minimized and shown again on the next Resize.
+                ' The overlays are hidden while minimized and shown again on the first Resize
+                ' after it.
                 FrmDraw.Visible = False
                 FrmMain.Visible = False
                 MinimumFlg = True
@@ -729,7 +730,7 @@ EndProce:
             FrmMain.Size = pctSize
             FrmDraw.Size = pctSize
             FrmPDF.Size = pctSize
-            If MinimumFlg = True Then
+            If MinimumFlg = True And WindowState <> FormWindowState.Minimized Then
                 FrmDraw.Visible = True
                 FrmMain.Visible = True
                 MinimumFlg = False

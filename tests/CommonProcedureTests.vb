@@ -29,6 +29,7 @@ Public Class CommonProcedureTests
     Public Sub GetFileNameKeepsTheNameWithoutItsLastExtension()
         Assert.Equal("b", GetFileName("C:\a\b.pdf"))
         Assert.Equal("a.b", GetFileName("a.b.pdf"))
+        Assert.Equal("b", GetFileName("C:\a\b"))
         Assert.Equal("", GetFileName(""))
     End Sub
 

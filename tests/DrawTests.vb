@@ -67,6 +67,13 @@ Public Class DrawTests
         Raise(label, "OnMouseDown", Mouse(5, 3))
         Raise(label, "OnMouseUp", Mouse(45, 23))
         Assert.Equal(New Point(90, 80), label.Location)
+        ' 右ボタンや、文字ツール以外で押して離しても動かない
+        Raise(label, "OnMouseDown", New MouseEventArgs(MouseButtons.Right, 1, 5, 3, 0))
+        Raise(label, "OnMouseUp", New MouseEventArgs(MouseButtons.Right, 1, 45, 23, 0))
+        Raise(frame.pctBtnPen, "OnClick", EventArgs.Empty)
+        Raise(label, "OnMouseDown", Mouse(5, 3))
+        Raise(label, "OnMouseUp", Mouse(45, 23))
+        Assert.Equal(New Point(90, 80), label.Location)
     End Sub
 
     <Fact>

@@ -201,6 +201,37 @@ Public Class SaveTests
         Assert.DoesNotContain("<InClipTag>", PdfText(Saved().Single()))
     End Sub
 
+    ''' <summary>
+    ''' 消せない一時ファイルがあっても、終了はエラーを一度出してプロセスを終える
+    ''' (プロセスごと終わるので、終了そのものは別のテスト実行で走らせる)
+    ''' </summary>
+    <Fact>
+    Public Sub ExitEndsWhenATempFileCannotBeDeleted()
+        Started()
+        Dim chattr = Sub(flag As String) Process.Start("chattr", flag & " """ & WorkingCopy & """").WaitForExit()
+        chattr("+i")
+        Try
+            Dim args = String.Format("""{0}"" ""{1}"" -noshadow -trait Run=Child",
+                                     IO.Path.GetFullPath(Environment.GetCommandLineArgs()(0)), GetType(SaveTests).Assembly.Location)
+            Using child = Process.Start(New ProcessStartInfo("mono", args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Dim ended = child.WaitForExit(60000)
+                If Not ended Then child.Kill()
+                Assert.True(ended)
+                ' テストの途中で Kill により終わった(128 + SIGKILL)
+                Assert.Equal(137, child.ExitCode)
+            End Using
+        Finally
+            chattr("-i")
+        End Try
+    End Sub
+
+    <Fact, Trait("Run", "Child")>
+    Public Sub ExitSystemInAChildRun()
+        Using answers As New Answers(Answers.Reply(DialogResult.OK))
+            ExitSystem()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ClosingBeforeAnySaveAsksAndNoKeepsTheWindow()
         Dim frame = Fresh()

@@ -43,6 +43,17 @@ Public Class StartTests
         Assert.Equal(New Size(1536, 3000), Forms.FrmMain.pctBase.Size)
         Assert.Contains("Saved_20261215120000(user)", Nodes(frame))
         Assert.DoesNotContain("RenderedPage", Nodes(frame))
+        ' 最小化で重ねたレイヤーを隠し、元に戻すと表示する
+        ' (ウィンドウマネージャーのない X では最小化できないので、ハンドルのないメイン画面で)
+        Using minimized As New FrmMainFrame With {.WindowState = FormWindowState.Minimized}
+            Raise(minimized, "OnResize", EventArgs.Empty)
+            Assert.False(Forms.FrmDraw.Visible)
+            Assert.False(Forms.FrmMain.Visible)
+            minimized.WindowState = FormWindowState.Normal
+            Raise(minimized, "OnResize", EventArgs.Empty)
+            Assert.True(Forms.FrmDraw.Visible)
+            Assert.True(Forms.FrmMain.Visible)
+        End Using
     End Sub
 
     <Fact>
