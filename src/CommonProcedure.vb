@@ -25,7 +25,7 @@ Public Module CommonProcedure
                 If doc Is Nothing Then
                 Else
                     'IEドキュメントのURLを取得
-                    CommonVariables.G_CrtURL = String.Format(CStr(doc.url))
+                    CommonVariables.G_CrtURL = CStr(doc.url)
                 End If
                 'コマンドライン引数がある場合
             Else

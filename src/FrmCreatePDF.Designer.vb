@@ -9,6 +9,8 @@ Partial Class FrmCreatePDF
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            '印刷用の非表示ブラウザも破棄
+            If disposing Then webBrowserForPrinting.Dispose()
         Finally
             MyBase.Dispose(disposing)
         End Try

@@ -108,11 +108,13 @@ Public Class FrmMain
             Select Case G_ToolType
                 Case CommonConst.PenTool, CommonConst.LineTool
                     intEventptn = CON_DRAW_PTN
+                    If Not p Is Nothing Then p.Dispose()
                     p = New Pen(G_SelColor, G_MojiSize)
                 Case CommonConst.EraseTool
                     intEventptn = CON_DRAW_PTN
                     ' The eraser is always CON_ERASE_SIZE (10) pixels wide, whatever size is
                     ' selected, and must stay black for RakugakiErase to clear it.
+                    If Not p Is Nothing Then p.Dispose()
                     p = New Pen(Color.Black, CON_ERASE_SIZE)
 
                 Case CommonConst.MojiTool
@@ -287,6 +289,8 @@ Public Class FrmMain
             ' The 7x7 dot has its top-left corner at the previous point and uses the same black,
             ' so it is cleared along with the line.
             Gr.FillEllipse(Brushes.Black, intX1, intY1, 7, 7)
+            '透過処理の前に、描画に使ったGraphicsを開放
+            Gr.Dispose()
             ' Erasing paints opaque black and then makes that exact color transparent, so the
             ' stroke becomes a clear hole in the sheet. Any pen stroke drawn in pure opaque black
             ' is cleared by this call as well.

@@ -478,6 +478,7 @@ EndProc:
             AddImgToPDF(page1, contentByte)
             'ドキュメント終了
             document.close()
+            readerPDF.close()
             'メモリ開放（念のため）
             GC.Collect()
         Catch ope As OutOfMemoryException
@@ -928,6 +929,9 @@ EndProce:
                     '文字のイメージを描画済みの落ちガキイメージ上に反映する
                     frmGra.DrawImage(myBmp, AllControl.Location.X, AllControl.Location.Y, AllControl.Width, AllControl.Height)
                     myGra.Dispose()
+                    myBmp.Dispose()
+                    myBru.Dispose()
+                    sf.Dispose()
                 End If
             Next
             frmGra.Dispose()
