@@ -321,7 +321,7 @@ Public Module CommonProcedure
 
         ' Color equality also compares the named state, so only an unnamed ARGB (255,0,0,1)
         ' matches, and a known color with the same value would not.
-        If chkcol = System.Drawing.Color.FromArgb(255, 0, 0, 1) Then
+        If chkcol = SelectBlackColor() Then
             ConvertColor = Color.Black
         Else
             ConvertColor = chkcol

@@ -59,7 +59,7 @@ Public Class FrmMain
             End With
             GC.Collect()
         Catch ex As OutOfMemoryException
-            CommonProcedure.AplErrEnd("メモリが不足しています。" & vbCrLf & "アプリケーションを終了します(T_T)")
+            CommonProcedure.AplErrEnd(CON_OUTOF_MEMORY_MSG)
         Catch ex As Exception
             CommonProcedure.ErrEnd(ex)
         End Try
@@ -276,7 +276,7 @@ Public Class FrmMain
             Gr.DrawLine(p, intX1, intY1, intX2, intY2)
             FrmDraw.PictureBox1.Refresh()
         Catch ex As OutOfMemoryException
-            CommonProcedure.AplErrEnd("メモリが不足しています。" & vbCrLf & "アプリケーションを終了します(T_T)")
+            CommonProcedure.AplErrEnd(CON_OUTOF_MEMORY_MSG)
         Catch ex As Exception
             CommonProcedure.ErrEnd(ex)
         End Try
@@ -300,7 +300,7 @@ Public Class FrmMain
             GC.Collect()
             FrmDraw.PictureBox1.Refresh()
         Catch ex As OutOfMemoryException
-            CommonProcedure.AplErrEnd("メモリが不足しています。" & vbCrLf & "アプリケーションを終了します(T_T)")
+            CommonProcedure.AplErrEnd(CON_OUTOF_MEMORY_MSG)
         Catch ex As Exception
             CommonProcedure.ErrEnd(ex)
         End Try
@@ -398,7 +398,7 @@ Public Class FrmMain
             '描画フォームのPictureBoxにビットマップを設定
             FrmDraw.PictureBox1.Image = bmpFrmDrow
         Catch ex As OutOfMemoryException
-            CommonProcedure.AplErrEnd("メモリが不足しています。" & vbCrLf & "アプリケーションを終了します(T_T)")
+            CommonProcedure.AplErrEnd(CON_OUTOF_MEMORY_MSG)
         Catch ex As Exception
             CommonProcedure.ErrEnd(ex)
         End Try

@@ -121,7 +121,7 @@ Public Class FrmMainFrame
             ' DrawItem イベントを追加
             AddHandler Me.cmbPenSize.DrawItem, AddressOf ComboBox_DrawItem
             '初期描画色設定
-            cmbPenSize.SelectedIndex = 2
+            cmbPenSize.SelectedIndex = CON_PEN_DEFAULT
             ' The swatch's back colour (red in the designer) is the stored current colour.
             ' SetColor reads it back from here.
             G_SelColor = pctBtnSelColor.BackColor
@@ -483,7 +483,7 @@ EndProc:
             GC.Collect()
         Catch ope As OutOfMemoryException
             '致命的なエラー　アプリを終了
-            AplErrEnd("メモリが不足しています。" & ControlChars.CrLf & "アプリケーションを終了します(T_T)")
+            AplErrEnd(CON_OUTOF_MEMORY_MSG)
         Catch ex As Exception
             Call ErrEnd(ex)
         End Try
@@ -561,7 +561,7 @@ EndProc:
             GC.Collect()
         Catch ope As OutOfMemoryException
             '致命的なエラー　アプリを終了
-            AplErrEnd("メモリが不足しています。" & ControlChars.CrLf & "アプリケーションを終了します(T_T)")
+            AplErrEnd(CON_OUTOF_MEMORY_MSG)
         Catch ex As Exception
             Call ErrEnd(ex)
         End Try
@@ -877,7 +877,7 @@ EndProce:
             GC.Collect()
         Catch ope As OutOfMemoryException
             '致命的なエラー　アプリを終了
-            AplErrEnd("メモリが不足しています。" & ControlChars.CrLf & "アプリケーションを終了します(T_T)")
+            AplErrEnd(CON_OUTOF_MEMORY_MSG)
         Catch ex As Exception
             Call ErrEnd(ex)
         End Try
