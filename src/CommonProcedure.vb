@@ -11,7 +11,7 @@ Public Module CommonProcedure
     Public Sub Main(ByVal CmdArgs() As String)
         Try
             'アプリパス取得
-            CommonVariables.G_PgmFolder = My.Application.Info.DirectoryPath.ToString
+            CommonVariables.G_PgmFolder = My.Application.Info.DirectoryPath
 
             Dim CrtURL As String = ""   'コマンドライン引数保存領域
             If CmdArgs.Length > 0 Then CrtURL = CmdArgs(0)
@@ -271,7 +271,6 @@ Public Module CommonProcedure
                 truncTo = len - idx
                 fileName = filePath.Substring(idx + 1, truncTo - 1)
 
-                len = fileName.Length()
                 ' Only the last extension is removed, so "a.b.pdf" gives "a.b". A name without "."
                 ' is kept whole.
                 idx = fileName.LastIndexOf(".")

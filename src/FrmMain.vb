@@ -102,8 +102,6 @@ Public Class FrmMain
             intMouseX1 = e.X
             intMouseY1 = e.Y
 
-            Dim cmb As New ComboBox
-            cmb = FrmMainFrame.cmbPenSize
             ' Any other tool leaves intEventptn and p as they were.
             Select Case G_ToolType
                 Case CommonConst.PenTool, CommonConst.LineTool

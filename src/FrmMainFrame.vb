@@ -111,9 +111,9 @@ Public Class FrmMainFrame
     Private Sub FrmMainFrameInit()
         Try
             'Panel2の割付指定
-            Panel2.Anchor = CType((((AnchorStyles.Top Or AnchorStyles.Bottom) _
-            Or AnchorStyles.Left) _
-            Or AnchorStyles.Right), AnchorStyles)
+            Panel2.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom _
+            Or AnchorStyles.Left _
+            Or AnchorStyles.Right
             ' ペンサイズ
             cmbPenSize.DropDownStyle = ComboBoxStyle.DropDownList
             ' 描画イベント(OwnerDrawFixed) 
@@ -152,7 +152,7 @@ Public Class FrmMainFrame
             Dim strSavePdfPath() As String = System.IO.Directory.GetFiles( _
                 strSaveFolder, "*.pdf", _
                 System.IO.SearchOption.TopDirectoryOnly)
-            Dim node As New TreeNode
+            Dim node As TreeNode
             Dim strBufFile As String
             Dim i As Integer
             For i = 0 To strSavePdfPath.Length - 1
@@ -192,7 +192,7 @@ Public Class FrmMainFrame
         Try
             ' The node is taken from the click point, since selection has not changed yet on
             ' MouseDown. Empty space gives Nothing.
-            objNode = CType(TreeView1.GetNodeAt(e.X, e.Y), TreeNode)
+            objNode = TreeView1.GetNodeAt(e.X, e.Y)
             If objNode Is Nothing Then
                 Exit Sub
             End If
@@ -867,7 +867,6 @@ EndProce:
     '=================================================================================
     Private Sub MakeRakugakiBitmap()
         Try
-            G_bmpImgDisp = New Bitmap(FrmDraw.PictureBox1.Image.Width, FrmDraw.PictureBox1.Height)
             ' Only the clone is kept. Later drawing on G_bmpImgDisp does not touch the PictureBox
             ' image.
             G_bmpImgDisp = DirectCast(FrmDraw.PictureBox1.Image.Clone(), Bitmap)
