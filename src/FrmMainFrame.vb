@@ -570,17 +570,17 @@ EndProc:
 
 #Region "保存先設定ボタン動作"
     Private Sub pctBtnSaveset_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctBtnSaveSet.Click
-        Dim fileenc As String
+        Dim strSaveFolder As String
         Try
             SelectTool(CommonConst.PdfSaveSet)
-            fileenc = My.Settings.SaveFolderSetting
+            strSaveFolder = My.Settings.SaveFolderSetting
             ' With a missing folder, the dialog opens at its own default path.
-            If System.IO.Directory.Exists(fileenc) = False Then
-                MessageBox.Show("保存先" & fileenc & "は" & ControlChars.CrLf _
+            If System.IO.Directory.Exists(strSaveFolder) = False Then
+                MessageBox.Show("保存先" & strSaveFolder & "は" & ControlChars.CrLf _
                                 & "存在しません。次のダイアログで、保存先を選択し直してください。")
             Else
                 ' 初期表示を設定する
-                Me.FolderBrowserDialog1.SelectedPath = fileenc
+                Me.FolderBrowserDialog1.SelectedPath = strSaveFolder
             End If
 
             If Me.FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
@@ -667,11 +667,11 @@ EndProce:
         Me.Close()
     End Sub
 
-    Private Sub pctBtnReExit_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctBtnExit.MouseEnter
+    Private Sub pctBtnExit_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctBtnExit.MouseEnter
         pctBtnExit.Image = My.Resources.exitON
     End Sub
 
-    Private Sub pctBtnReExit_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctBtnExit.MouseLeave
+    Private Sub pctBtnExit_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles pctBtnExit.MouseLeave
         pctBtnExit.Image = My.Resources._exit
     End Sub
 #End Region
@@ -712,7 +712,7 @@ EndProce:
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub FormMainFrame_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub FrmMainFrame_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         Try
             '最小化を無視する
             If WindowState = FormWindowState.Minimized Then
@@ -746,11 +746,11 @@ EndProce:
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub SetSaveFolder()
-        Dim fileenc As String
+        Dim strSaveFolder As String
         Try
             If System.IO.Directory.Exists(My.Settings.SaveFolderSetting) = False Then
-                fileenc = My.Settings.SaveFolderSetting
-                MessageBox.Show("保存先" & fileenc & "は" & ControlChars.CrLf & "存在しません。保存先を確認してください。")
+                strSaveFolder = My.Settings.SaveFolderSetting
+                MessageBox.Show("保存先" & strSaveFolder & "は" & ControlChars.CrLf & "存在しません。保存先を確認してください。")
             Else
                 'この行をつけると選択フォルダの設定はされない。初期設定の保持のみ
                 Me.FolderBrowserDialog1.SelectedPath = My.Settings.SaveFolderSetting
