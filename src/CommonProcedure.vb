@@ -66,13 +66,8 @@ Public Module CommonProcedure
             FrmPDF.AxAcroPDF1.Dispose()
         End If
 
-        Dim ps() As System.Diagnostics.Process
-
-        ps = System.Diagnostics.Process.GetProcessesByName(
-        System.Diagnostics.Process.GetCurrentProcess().ProcessName)
-
-        '見つかったプロセスのうち、自分自身のプロセスを終了
-        Array.Find(ps, Function(p) p.Id = System.Diagnostics.Process.GetCurrentProcess().Id).Kill()
+        '自分自身のプロセスを終了
+        System.Diagnostics.Process.GetCurrentProcess().Kill()
     End Sub
 
     ''' <summary>
