@@ -177,18 +177,16 @@ Public Module CommonProcedure
     ''' <summary>
     ''' スクロールバーハンドル処理
     ''' </summary>
+    ''' <param name="frm">スクロールしたフォーム</param>
     ''' <param name="e">スクロールイベント</param>
-    Public Sub FormScrool(ByVal e As System.Windows.Forms.ScrollEventArgs)
+    Public Sub FormScrool(ByVal frm As Form, ByVal e As System.Windows.Forms.ScrollEventArgs)
         Try
             '■前回処理時スクロール量と比した結果で処理を分岐
             If e.NewValue = e.OldValue Then Exit Sub
-            '■スクロール方向を取得し、座標を保存
-            If e.ScrollOrientation = ScrollOrientation.VerticalScroll Then
-                ' The position is stored so that later wheel scrolling starts from here.
-                G_PDFSclY = e.NewValue
-            ElseIf e.ScrollOrientation = ScrollOrientation.HorizontalScroll Then
-                G_PDFSclX = e.NewValue
-            End If
+            '■スクロールしたフォームの座標を保存(どちらのスクロールバーでも同じ)
+            ' The position is stored so that later wheel scrolling starts from here.
+            G_PDFSclX = -frm.AutoScrollPosition.X
+            G_PDFSclY = -frm.AutoScrollPosition.Y
             '■全コントロールのスクロール位置をセット
             FrmMain.AutoScrollPosition = New Point(G_PDFSclX, G_PDFSclY)
             ' The same position is applied to all three forms so that the PDF and the drawing stay

@@ -11,6 +11,6 @@ Public Class FrmDraw
     End Sub
 
     Public Sub FrmDraw_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles Me.Scroll
-        FormScrool(e)
+        FormScrool(Me, e)
     End Sub
 End Class

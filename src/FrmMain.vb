@@ -72,7 +72,7 @@ Public Class FrmMain
     End Sub
 
     Private Sub FrmMain_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles Me.Scroll
-        CommonProcedure.FormScrool(e)
+        CommonProcedure.FormScrool(Me, e)
     End Sub
 
     Private Sub FrmMain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown

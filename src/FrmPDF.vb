@@ -20,6 +20,6 @@ Public Class FrmPDF
     End Sub
 
     Private Sub FrmPDF_Scroll(ByVal sender As Object, ByVal e As System.Windows.Forms.ScrollEventArgs) Handles Me.Scroll
-        FormScrool(e)
+        FormScrool(Me, e)
     End Sub
 End Class

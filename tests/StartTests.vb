@@ -66,5 +66,10 @@ Public Class StartTests
         Assert.Equal(-120, Forms.FrmMain.AutoScrollPosition.Y)
         Assert.Equal(-120, Forms.FrmDraw.AutoScrollPosition.Y)
         Assert.Equal(-120, Forms.FrmPDF.AutoScrollPosition.Y)
+        ' スクロールバー: Monoは向きのないScrollEventArgsを渡す
+        Forms.FrmDraw.AutoScrollPosition = New Point(0, 160)
+        Raise(Forms.FrmDraw, "OnScroll", New ScrollEventArgs(ScrollEventType.EndScroll, 160))
+        Assert.Equal(New Point(0, -160), Forms.FrmMain.AutoScrollPosition)
+        Assert.Equal(New Point(0, -160), Forms.FrmPDF.AutoScrollPosition)
     End Sub
 End Class
